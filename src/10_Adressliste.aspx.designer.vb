@@ -1,0 +1,177 @@
+Option Strict On
+Option Explicit On
+
+
+Partial Public Class CRM_Adressliste
+
+    '''<summary>
+    '''Image1 Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents Image1 As Global.System.Web.UI.WebControls.Image
+
+    '''<summary>
+    '''Menu1 Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents Menu1 As Global.Syncfusion.JavaScript.Web.Menu
+
+    '''<summary>
+    '''ControlCenter Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents ControlCenter As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Kunden Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents Kunden As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Angebote Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents Angebote As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Kalender Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents Kalender As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Aufgaben Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents Aufgaben As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Berichte Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents Berichte As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Auskünfte Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents Auskünfte As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Dokumente Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents Dokumente As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Wettbewerb Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents Wettbewerb As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Kommunikation Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents Kommunikation As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Routenplaner Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents Routenplaner As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''form1 Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents form1 As Global.System.Web.UI.HtmlControls.HtmlForm
+
+    '''<summary>
+    '''TXTUser Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents TXTUser As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''TXTAdresse Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents TXTAdresse As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''ScriptManager1 Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents ScriptManager1 As Global.System.Web.UI.ScriptManager
+
+    '''<summary>
+    '''Grid1 Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents Grid1 As Global.Syncfusion.JavaScript.Web.Grid
+
+    '''<summary>
+    '''SqlDataSource1 Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiertes Feld.
+    '''Zum Ändern Feldliste in Designer in Code-Datei verschieben.
+    '''</remarks>
+    Protected WithEvents SqlDataSource1 As Global.System.Web.UI.WebControls.SqlDataSource
+End Class

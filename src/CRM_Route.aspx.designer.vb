@@ -1,0 +1,2 @@
+Partial Public Class CRM_Route
+End Class

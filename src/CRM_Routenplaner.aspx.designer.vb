@@ -1,0 +1,191 @@
+Partial Public Class CRM_Routenplaner
+
+    '''<summary>
+    '''form1-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents form1 As Global.System.Web.UI.HtmlControls.HtmlForm
+
+    '''<summary>
+    '''Image1-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents Image1 As Global.System.Web.UI.WebControls.Image
+
+    '''<summary>
+    '''Menu1-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents Menu1 As Global.Syncfusion.JavaScript.Web.Menu
+
+    '''<summary>
+    '''ControlCenter-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents ControlCenter As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Kunden-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents Kunden As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Angebote-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents Angebote As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Kalender-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents Kalender As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Aufgaben-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents Aufgaben As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Berichte-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents Berichte As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Auskünfte-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents Auskünfte As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Dokumente-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents Dokumente As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Wettbewerb-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents Wettbewerb As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Kommunikation-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents Kommunikation As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Routenplaner-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents Routenplaner As Global.Syncfusion.JavaScript.Web.MenuItem
+
+    '''<summary>
+    '''Button1-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents Button1 As Global.System.Web.UI.WebControls.Button
+
+    '''<summary>
+    '''Grid1-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents Grid1 As Global.Syncfusion.JavaScript.Web.Grid
+
+    '''<summary>
+    '''SqlDataSource1-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents SqlDataSource1 As Global.System.Web.UI.WebControls.SqlDataSource
+
+    '''<summary>
+    '''Grid2-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents Grid2 As Global.Syncfusion.JavaScript.Web.Grid
+
+    '''<summary>
+    '''SqlDataSource2-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents SqlDataSource2 As Global.System.Web.UI.WebControls.SqlDataSource
+
+    '''<summary>
+    '''TextBox1-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents TextBox1 As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''ScriptManager1-Steuerelement.
+    '''</summary>
+    '''<remarks>
+    '''Automatisch generiert.
+    '''Um Änderungen vorzunehmen, verschieben Sie die Deklaration der Designer-Variable aus der Designer-Datei in eine Code-Nachlass-Datei.
+    '''</remarks>
+    Protected WithEvents ScriptManager1 As Global.System.Web.UI.ScriptManager
+End Class

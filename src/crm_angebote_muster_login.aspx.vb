@@ -1,0 +1,27 @@
+Imports System.Math
+Public Class crm_angebote_muster_login
+    Inherits System.Web.UI.Page
+
+    Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+
+    End Sub
+
+    Protected Sub ImageButton1_Click(sender As Object, e As System.Web.UI.ImageClickEventArgs) Handles ImageButton1.Click
+        Dim clrText As String = "xx!!!xxx..."
+        Dim user As String
+        Dim password As String
+
+        user = Request.Form("Text1")
+        ueb_Benutzer = user
+        password = Request.Form("Password1")
+
+
+        Dim indexVent As String = user
+
+
+        Session.Add("ueb_vertreter", (indexVent))
+        Response.Redirect("CRM_Angebote_Muster.aspx")
+
+
+    End Sub
+End Class
