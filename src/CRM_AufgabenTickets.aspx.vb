@@ -91,6 +91,7 @@ Public Class CRM_AufgabenTickets
         DDListY.Add(New With {.text = "niedrig", .value = "niedrig"})
         DDListY.Add(New With {.text = "hoch", .value = "hoch"})
         DDListY.Add(New With {.text = "standby", .value = "standby"})
+        DropDownList8.DataSource = DDListY
 
 
     End Sub

@@ -1,0 +1,1 @@
+<%@ Application Language="VB" Codebehind="Global.asax.vb" Inherits="CRM_Evolution.Global_asax" %>
