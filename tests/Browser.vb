@@ -56,8 +56,22 @@ Public Class Browser
     Public Function Field(name As String) As String
         Dim input = Regex.Match(Html, "<input\b[^>]*\bname=""" & Regex.Escape(name) & """[^>]*>")
         If input.Success Then Return If(Attr(input.Value, "value"), "")
+        Dim choices = Options(name)
+        If choices.Count > 0 Then
+            Dim selected = Regex.Match(SelectOf(name), "<option\b[^>]*\bselected\b[^>]*>")
+            Return If(selected.Success, Attr(selected.Value, "value"), choices(0))
+        End If
         Dim area = Regex.Match(Html, "<textarea\b[^>]*\bname=""" & Regex.Escape(name) & """[^>]*>(.*?)</textarea>", RegexOptions.Singleline)
         Return HttpUtility.HtmlDecode(area.Groups(1).Value)
+    End Function
+
+    ''' <summary>The option values of a select of the current page.</summary>
+    Public Function Options(name As String) As List(Of String)
+        Return Regex.Matches(SelectOf(name), "<option\b[^>]*>").Cast(Of Match)().Select(Function(o) If(Attr(o.Value, "value"), "")).ToList()
+    End Function
+
+    Private Function SelectOf(name As String) As String
+        Return Regex.Match(Html, "<select\b[^>]*\bname=""" & Regex.Escape(name) & """.*?</select>", RegexOptions.Singleline).Value
     End Function
 
     ''' <summary>The cells of the data rows of a grid of the current page.</summary>

@@ -56,8 +56,9 @@ Public Class GridPageTests
     Public Sub AddressListShowsAllAddresses()
         Dim browser As New Browser
         browser.Open("10_Adressliste.aspx")
-        Assert.Equal(4, browser.GridRows("Grid1").Count)
-        Assert.Contains(browser.GridRows("Grid1"), Function(r) r.Contains("Delta, Dortmund"))
+        For Each matchcode In {"Alpha GmbH, Essen", "Beta AG, Köln", "Gamma KG, Bonn", "Delta, Dortmund"}
+            Assert.Contains(browser.GridRows("Grid1"), Function(r) r.Contains(matchcode))
+        Next
     End Sub
 
     <Fact>
