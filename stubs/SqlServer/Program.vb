@@ -1,12 +1,9 @@
 ' Stand-in for Microsoft SQL Server, for running the CRM on one machine: speaks enough TDS 7.4 for
 ' Mono's System.Data.SqlClient and hands each statement to SQLite, one database file per catalog.
 '
-' Start it from the repository root:  dotnet run --project stubs/SqlServer -- [options]
-'   --fresh       delete the database files first, so they are made anew from the scripts
-'   --verbose     print one line per statement
-'   --db DIR      folder of the scripts <catalog>.sql (default: db)
-'   --data DIR    folder of the files <catalog>.db (default: stubs/SqlServer/data)
-' A catalog's file is created from its script when it is missing. The program listens on
+' Start it from the repository root:  dotnet run --project stubs/SqlServer -- [--fresh]
+' A catalog's file stubs/SqlServer/data/<catalog>.db is created from its script db/<catalog>.sql when it is
+' missing; --fresh deletes the files first, so they are made anew from the scripts. The program listens on
 ' TCP 127.0.0.1:1433 (TDS) and UDP 127.0.0.1:1434 (SQL Server Browser: every instance is on 1433).
 Imports System.IO
 Imports System.Net
@@ -16,25 +13,14 @@ Imports System.Threading
 Imports Microsoft.Data.Sqlite
 
 Module Program
-    Public Verbose As Boolean
     ' Catalog name (compared case-insensitively, as SQL Server does) -> SQLite connection string.
     Public ReadOnly Catalogs As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
 
     Function Main(args As String()) As Integer
-        Dim dbDir = "db", dataDir = Path.Combine("stubs", "SqlServer", "data"), fresh = False
-        For i = 0 To args.Length - 1
-            Select Case args(i)
-                Case "--fresh" : fresh = True
-                Case "--verbose" : Verbose = True
-                Case "--db" : i += 1 : dbDir = args(i)
-                Case "--data" : i += 1 : dataDir = args(i)
-                Case Else
-                    Console.Error.WriteLine("unknown option " & args(i))
-                    Return 2
-            End Select
-        Next
+        Dim dbDir = "db", dataDir = Path.Combine("stubs", "SqlServer", "data")
+        Dim fresh = args.Contains("--fresh")
         If Not Directory.Exists(dbDir) Then
-            Console.Error.WriteLine("no folder " & Path.GetFullPath(dbDir) & " (start from the repository root or give --db)")
+            Console.Error.WriteLine("no folder " & Path.GetFullPath(dbDir) & " (start from the repository root)")
             Return 2
         End If
         Directory.CreateDirectory(dataDir)

@@ -31,7 +31,6 @@ Partial Class Session
                 Dim msg = ReadMessage(type, reset)
                 ' A pooled connection handed out again: its session options go back to the login's.
                 If reset Then fmtOnly = False : browse = False
-                If reset AndAlso Verbose Then Console.WriteLine(catalog & ": (connection reset)")
                 Select Case type
                     Case 18 : Send(PreloginReply())
                     Case 16 : If Not Login(msg) Then Exit Do

@@ -32,7 +32,6 @@ Partial Class Session
     ' the rest of the batch is skipped; the connection stays usable.
     Function Execute(text As String, params As Dictionary(Of String, Object), t As Tokens, doneToken As Byte) As Boolean
         For Each stmt In SplitStatements(text)
-            If Verbose Then Console.WriteLine(catalog & ": " & stmt)
             Dim setOption = Regex.Match(stmt, "^SET\s+(\w+)\s+(ON|OFF)$", RegexOptions.IgnoreCase)
             Dim isOn = setOption.Groups(2).Value.Equals("ON", StringComparison.OrdinalIgnoreCase)
             Select Case setOption.Groups(1).Value.ToUpperInvariant()
@@ -43,7 +42,6 @@ Partial Class Session
             Try
                 RunStatement(stmt, params, t, doneToken)
             Catch ex As Exception
-                If Verbose Then Console.WriteLine(catalog & ": error: " & ex.Message)
                 t.Error(50000, ex.Message)
                 t.Done(doneToken, 2, 0, 0)
                 Return False

@@ -8,20 +8,10 @@ Imports System.Web.UI
 
 Namespace Syncfusion.JavaScript.Web
 
-    Public Class DropDownListItem
-        Public Property Text As String
-        Public Property Value As String
-    End Class
-
-    ' <select name=UniqueID>: items from DataSource (objects with text and value) or from <Items>.
-    <ParseChildren(True), PersistChildren(False)>
-    Public Class DropDownList
+    ' A control whose string Value is posted under its UniqueID and kept across postbacks.
+    Public MustInherit Class ValueControl
         Inherits Control
         Implements IPostBackDataHandler
-
-        Public Property DataSource As Object
-        <PersistenceMode(PersistenceMode.InnerProperty)>
-        Public ReadOnly Property Items As New List(Of DropDownListItem)
 
         Public Property Value As String
             Get
@@ -32,16 +22,31 @@ Namespace Syncfusion.JavaScript.Web
             End Set
         End Property
 
-        Protected Overrides Sub Render(w As HtmlTextWriter)
-            WriteSelect(w, UniqueID, If(CType(DataSource, IEnumerable), Items), Value, False, Attr("id", ClientID))
-        End Sub
-
         Public Function LoadPostData(key As String, values As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
             Value = values(key)
             Return False
         End Function
 
         Public Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
+        End Sub
+    End Class
+
+    Public Class DropDownListItem
+        Public Property Text As String
+        Public Property Value As String
+    End Class
+
+    ' <select name=UniqueID>: items from DataSource (objects with text and value) or from <Items>.
+    <ParseChildren(True), PersistChildren(False)>
+    Public Class DropDownList
+        Inherits ValueControl
+
+        Public Property DataSource As Object
+        <PersistenceMode(PersistenceMode.InnerProperty)>
+        Public ReadOnly Property Items As New List(Of DropDownListItem)
+
+        Protected Overrides Sub Render(w As HtmlTextWriter)
+            WriteSelect(w, UniqueID, If(CType(DataSource, IEnumerable), Items), Value, False, Attr("id", ClientID))
         End Sub
     End Class
 
@@ -75,55 +80,19 @@ Namespace Syncfusion.JavaScript.Web
 
     ' <input type="text" name=UniqueID>.
     Public Class MaskEdit
-        Inherits Control
-        Implements IPostBackDataHandler
-
-        Public Property Value As String
-            Get
-                Return CStr(ViewState("Value"))
-            End Get
-            Set(v As String)
-                ViewState("Value") = v
-            End Set
-        End Property
+        Inherits ValueControl
 
         Protected Overrides Sub Render(w As HtmlTextWriter)
             w.Write("<input type=""text""" & Attr("name", UniqueID) & Attr("id", ClientID) & Attr("value", Value) & " />")
-        End Sub
-
-        Public Function LoadPostData(key As String, values As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
-            Value = values(key)
-            Return False
-        End Function
-
-        Public Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
         End Sub
     End Class
 
     ' <textarea name=UniqueID>.
     Public Class RTE
-        Inherits Control
-        Implements IPostBackDataHandler
-
-        Public Property Value As String
-            Get
-                Return CStr(ViewState("Value"))
-            End Get
-            Set(v As String)
-                ViewState("Value") = v
-            End Set
-        End Property
+        Inherits ValueControl
 
         Protected Overrides Sub Render(w As HtmlTextWriter)
             w.Write("<textarea" & Attr("name", UniqueID) & Attr("id", ClientID) & " rows=""6"" cols=""60"">" & Enc(Value) & "</textarea>")
-        End Sub
-
-        Public Function LoadPostData(key As String, values As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
-            Value = values(key)
-            Return False
-        End Function
-
-        Public Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
         End Sub
     End Class
 
