@@ -11,4 +11,17 @@ Public Class HomeTests
         Assert.NotEmpty(css)
         Assert.Contains("font-family", browser.Open(css))
     End Sub
+
+    <Fact>
+    Public Sub LoginLinkOfMasterOpensLoginPage()
+        Dim browser As New Browser
+        Dim html = browser.Open("/")
+        Dim target = Regex.Match(html, "__doPostBack\(&#39;([^&]+)&#39;,&#39;&#39;\)"">Login<").Groups(1).Value
+        Assert.NotEmpty(target)
+        html = browser.PostBack(target, "")
+        Assert.EndsWith("/crm_login.aspx", browser.Url.AbsolutePath)
+        Assert.Contains("name=""Password1""", html)
+        browser.Post("Text1", "hm", "Password1", "geheim1", "ImageButton1.x", "5", "ImageButton1.y", "5")
+        Assert.EndsWith("/PX_Vertreterauskunft.aspx", browser.Url.AbsolutePath)
+    End Sub
 End Class

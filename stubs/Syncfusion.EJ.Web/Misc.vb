@@ -5,15 +5,12 @@ Imports System.Web.UI
 
 Namespace Syncfusion.JavaScript.Web
 
-    ' The weeks (Monday first) of the month of CurrentDate, today when unset.
+    ' The weeks (Monday first) of the current month.
     Public Class Schedule
         Inherits Control
 
-        Public Property CurrentDate As Date
-
         Protected Overrides Sub Render(w As HtmlTextWriter)
-            Dim first = If(CurrentDate = Date.MinValue, Date.Today, CurrentDate)
-            first = New Date(first.Year, first.Month, 1)
+            Dim first = New Date(Date.Today.Year, Date.Today.Month, 1)
             w.Write("<table" & Attr("id", ClientID) & " class=""e-schedule""><caption>" &
                     Enc(first.ToString("MMMM yyyy", CultureInfo.GetCultureInfo("de-DE"))) & "</caption><tr>")
             For Each d In {"Mo", "Di", "Mi", "Do", "Fr", "Sa", "So"}
