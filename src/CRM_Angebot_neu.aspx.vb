@@ -82,7 +82,7 @@ Public Class CRM_Angebot_neu
 
     Function ConnStringServerDB(server As String, database As String)
 
-        ConnStringServerDB = "data source=" & server & ";initial catalog=" & database & ";user id=sa;Password=<password>;persist security info=False"
+        ConnStringServerDB = "data source=" & server & ";initial catalog=" & database & ";user id=" & ConfigurationManager.AppSettings("DBUser") & ";Password=" & ConfigurationManager.AppSettings("DBPassword") & ";persist security info=False"
         Return ConnStringServerDB
     End Function
 

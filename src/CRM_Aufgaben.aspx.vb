@@ -112,7 +112,7 @@ Public Class CRM_Aufgaben
         Dim stre
         stre = "data source=" & server _
        + ";initial catalog=" & database _
-       + ";user id=sa;Password=YOUR_PASSWORD" _
+       + ";user id=" & ConfigurationManager.AppSettings("DBUser") & ";Password=" & ConfigurationManager.AppSettings("DBPassword") _
        + ";persist security info=False"
 
         ConnStringServerDB = stre

@@ -9,18 +9,20 @@ Public Class CRM_AufgabenTickets
     Inherits System.Web.UI.Page
 
     ''' <summary>
-    ''' Runs on every request, postbacks included, so the lists are rebuilt and the user and address
-    ''' fields are reset from the query string each time.
+    ''' Runs on every request, postbacks included, so the lists are rebuilt each time; the user and
+    ''' address fields are set from the query string on the first request only.
     ''' </summary>
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        TXTUser.Text = ueb_Benutzer
-        TXTAdresse.Text = Request.QueryString("Adr")
+        If Not IsPostBack Then
+            TXTUser.Text = ueb_Benutzer
+            TXTAdresse.Text = Request.QueryString("Adr")
 
-        DropDownList5.Value = TXTUser.Text
-        ' The customer list uses Name1 as its value, so the Adr parameter only preselects an entry
-        ' when it equals a customer's Name1 exactly.
-        DropDownList9.Value = TXTAdresse.Text
+            DropDownList5.Value = TXTUser.Text
+            ' The customer list uses Name1 as its value, so the Adr parameter only preselects an entry
+            ' when it equals a customer's Name1 exactly.
+            DropDownList9.Value = TXTAdresse.Text
+        End If
 
         Dim Dropdata As New List(Of Object)()
         Dim Listitem As New ListItem("", "")
@@ -100,7 +102,7 @@ Public Class CRM_AufgabenTickets
         ' connection has been opened.
         Return "data source=" + server + ";" +
                         "initial catalog=" + database + ";" +
-                        "user id=" + "sa" + ";" + "Password=<PASSWORD>;persist security info=False"
+                        "user id=" + ConfigurationManager.AppSettings("DBUser") + ";" + "Password=" + ConfigurationManager.AppSettings("DBPassword") + ";persist security info=False"
     End Function
 
     Protected Sub speichern0_Click(Sender As Object, e As ButtonEventArgs) Handles speichern0.Click

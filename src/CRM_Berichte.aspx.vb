@@ -82,7 +82,7 @@ Public Class CRM_Berichte
     End Sub
 
     Public Function ConnStringServerDB(server As String, database As String)
-        Return "data source=" & server & ";initial catalog=" & database & ";user id=sa;Password=<SQL_PASSWORD>;persist security info=False"
+        Return "data source=" & server & ";initial catalog=" & database & ";user id=" & ConfigurationManager.AppSettings("DBUser") & ";Password=" & ConfigurationManager.AppSettings("DBPassword") & ";persist security info=False"
     End Function
 
     Protected Sub Button2_Click(ByVal Sender As System.Object, ByVal e As Syncfusion.JavaScript.Web.ButtonEventArgs) Handles Button2.Click
@@ -107,7 +107,7 @@ Public Class CRM_Berichte
         SQLQuery = "select * from CRM_Berichte where [Lfd_Nr]=@Lfd_Nr"
 
 
-        On Error Resume Next
+        On Error GoTo Fehler
         'SCHRITT 1. Connection
         XDBCon = New SqlClient.SqlConnection(Me.ConnStringServerDB("sqlhost.example\sqlexpress", "CRM_HC"))
 
@@ -138,7 +138,7 @@ Public Class CRM_Berichte
 
 
         Else
-            On Error Resume Next
+            On Error GoTo Fehler
             XDSSet.Tables(0).Rows(0)("Vertreter") = DropDownList1.Value
             XDSSet.Tables(0).Rows(0)("Adresse_Matchcode") = DropDownList3.Value
             XDSSet.Tables(0).Rows(0)("Status") = DropDownList2.Value
@@ -151,7 +151,9 @@ Public Class CRM_Berichte
         End If
 
         XDBCon.Close()
-
+        Exit Sub
+Fehler:
+        MsgBox(Err.Description, , "CRM")
     End Sub
 
     Protected Sub Button1_Click(ByVal Sender As System.Object, ByVal e As Syncfusion.JavaScript.Web.ButtonEventArgs) Handles Button1.Click

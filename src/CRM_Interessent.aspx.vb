@@ -83,7 +83,7 @@ Public Class CRM_Interessent
 
     Function ConnStringServerDB(ByVal server As String, ByVal database As String) 'Serververbindung herstellen mit MS-SQL
 
-        Return "data source=" + server & ";" & "initial catalog=" + database + ";" & "user id=sa;Password=<password>;persist security info=False"
+        Return "data source=" + server & ";" & "initial catalog=" + database + ";" & "user id=" & ConfigurationManager.AppSettings("DBUser") & ";Password=" & ConfigurationManager.AppSettings("DBPassword") & ";persist security info=False"
 
     End Function
 End Class

@@ -28,6 +28,6 @@ Public Class CRM_Wettbewerb
         Grid1.Columns(7).DataSource = datac
     End Sub
     Function ConnStringServerDB(ByVal server As String, database As String)
-        Return "data source=" + server + ";initial catalog=" + database + ";user id=sa;Password=<password>;persist security info=False"
+        Return "data source=" + server + ";initial catalog=" + database + ";user id=" + ConfigurationManager.AppSettings("DBUser") + ";Password=" + ConfigurationManager.AppSettings("DBPassword") + ";persist security info=False"
     End Function
 End Class

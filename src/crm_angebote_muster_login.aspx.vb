@@ -14,7 +14,17 @@ Public Class crm_angebote_muster_login
         user = Request.Form("Text1")
         ueb_Benutzer = user
         password = Request.Form("Password1")
-
+        Dim conn As New SqlClient.SqlConnection(ConfigurationManager.ConnectionStrings("TALSATIA-GMBH").ConnectionString)
+        Dim command As New SqlClient.SqlCommand("select * from khkvertreter where [user_kuerzelcrm]=@benutzer", conn)
+        command.Parameters.AddWithValue("@benutzer", If(user, String.Empty))
+        Dim ds As New DataSet
+        Dim sql_Data As New SqlClient.SqlDataAdapter(command)
+        sql_Data.Fill(ds)
+        If ds.Tables(0).Rows.Count > 0 Then clrText = ds.Tables(0).Rows(0).Item("user_kennwortcrm")
+        If ds.Tables(0).Rows.Count = 0 OrElse password <> clrText Then
+            MsgBox("Falsches Kennwort", MsgBoxStyle.OkOnly, "CRM")
+            Exit Sub
+        End If
 
         Dim indexVent As String = user
 

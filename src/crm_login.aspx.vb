@@ -31,7 +31,7 @@ Public Class crm_login
             temp32 = ds.Tables(0).Rows(0).Item("Matchcode")
         End If
         conn.Close()
-        If kennwort = temp Then
+        If ds.Tables(0).Rows.Count > 0 AndAlso kennwort = temp Then
             Session.Add("ueb_vertreter", temp32)
             Response.Redirect("PX_Vertreterauskunft.aspx")
         Else
@@ -42,8 +42,8 @@ Public Class crm_login
     Public Function ConnStringServerDB(ByVal server As String, ByVal database As String) As Object
         Return "data source=" & server &
     ";initial catalog=" & database &
-    ";user id=sa;" &
-    "Password=<password>;persist security info=False"
+    ";user id=" & ConfigurationManager.AppSettings("DBUser") & ";" &
+    "Password=" & ConfigurationManager.AppSettings("DBPassword") & ";persist security info=False"
 
     End Function
 

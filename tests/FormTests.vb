@@ -39,6 +39,16 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub ReportWithoutDateIsNotStoredAndTheErrorIsShown()
+        Dim before = Database.Query("CRM_HC", "select count(*) from CRM_Berichte").Single()(0)
+        Dim browser As New Browser
+        browser.Open("CRM_Berichte.aspx")
+        browser.Post(Report.Concat({"Datepicker1", "", "Button2", "Speichern"}).ToArray())
+        Assert.Contains("alert(""", browser.Html)
+        Assert.Equal(before, Database.Query("CRM_HC", "select count(*) from CRM_Berichte").Single()(0))
+    End Sub
+
+    <Fact>
     Public Sub ReportListsOfferCustomersStatusesAndRepresentatives()
         Dim browser As New Browser
         browser.Open("CRM_Berichte.aspx")
@@ -58,5 +68,7 @@ Public Class FormTests
                      browser.Options("DropDownList7").Where(Function(o) o <> ""))
         Assert.Equal({"normal", "niedrig", "hoch", "standby"}, browser.Options("DropDownList8").Where(Function(o) o <> ""))
         Assert.Equal(CLng(Database.Query("CRM_HC", "select count(*) from CRM_Tickets").Single()(0)), CLng(browser.GridRows("Grid1").Count))
+        browser.Post("DropDownList5", "as", "DropDownList9", "Gamma KG", "TXTAdresse", "Gamma KG", "speichern0", "Speichern")
+        Assert.Equal({"as", "Gamma KG", "Gamma KG"}, {"DropDownList5", "DropDownList9", "TXTAdresse"}.Select(Function(f) browser.Field(f)))
     End Sub
 End Class

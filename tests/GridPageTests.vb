@@ -17,7 +17,7 @@ Public Class GridPageTests
 
     <Fact>
     Public Sub MusterLoginShowsUserAndArticles()
-        Dim browser = LoginTests.LogIn("hm", "egal", "crm_angebote_muster_login.aspx")
+        Dim browser = LoginTests.LogIn("hm", "geheim1", "crm_angebote_muster_login.aspx")
         Assert.EndsWith("/CRM_Angebote_Muster.aspx", browser.Url.AbsolutePath)
         Assert.Equal("hm", browser.Field("TextBox2"))
         Assert.Equal(3, browser.GridRows("Grid1").Count)

@@ -14,18 +14,12 @@ Public Class LoginTests
     End Sub
 
     <Theory>
-    <InlineData("hm", "falsch")>
-    <InlineData("niemand", "geheim1")>
-    Public Sub WrongPasswordOrUnknownUserStaysOnLoginPage(user As String, password As String)
-        Dim browser = LogIn(user, password)
-        Assert.EndsWith("/crm_login.aspx", browser.Url.AbsolutePath)
+    <InlineData("hm", "falsch", "crm_login.aspx")>
+    <InlineData("niemand", "geheim1", "crm_login.aspx")>
+    <InlineData("hm", "falsch", "crm_angebote_muster_login.aspx")>
+    Public Sub WrongPasswordOrUnknownUserStaysOnLoginPage(user As String, password As String, page As String)
+        Dim browser = LogIn(user, password, page)
+        Assert.EndsWith("/" & page, browser.Url.AbsolutePath)
         Assert.Contains("alert(""Falsches Kennwort"");", browser.Html)
-    End Sub
-
-    <Fact>
-    Public Sub MusterLoginOpensOfferTemplatesWithTheUser()
-        Dim browser = LogIn("hm", "egal", "crm_angebote_muster_login.aspx")
-        Assert.EndsWith("/CRM_Angebote_Muster.aspx", browser.Url.AbsolutePath)
-        Assert.Equal("hm", browser.Field("TextBox2"))
     End Sub
 End Class

@@ -29,17 +29,33 @@ Public Class RemainingPageTests
         Assert.Equal(addresses, Database.Query("TALSATIA-GMBH", "select count(*) from KHKAdressen").Single()(0))
     End Sub
 
+    Private Shared ReadOnly Evaluation As String() = {"DropDownList1", "202501", "DropDownList2", "202502", "DropDownList3", "202601", "DropDownList4", "202602", "Button1", "Auswerten"}
+    Private Shared ReadOnly Evaluated As String() = {"A100 1 D10001 15 75 8 44", "A100 2 D10003 0 0 3 18", "A200 0 D10002 24 48 30 66", "A300 0 D10003 0 0 2 30"}
+
+    Private Shared Function Figures() As IEnumerable(Of String)
+        Return Database.Query("TALSATIA-GMBH", "select Artikel, AuspraegungID, Kunde, Menge, Umsatz, Menge_vgl, Umsatz_vgl " &
+            "from hc_tb_umsatzauswertung_temp order by Artikel, AuspraegungID").Select(Function(r) String.Join(" ", r))
+    End Function
+
     <Fact>
     Public Sub SalesEvaluationComparesTwoPeriodRangesFromAnEmptyTable()
         Dim browser As New Browser
         browser.Open("CRM_Umsatzauswertung.aspx")
-        Dim expected = {"A100 1 D10001 15 75 8 44", "A100 2 D10003 0 0 3 18", "A200 0 D10002 24 48 30 66", "A300 0 D10003 0 0 2 30"}
         For run = 1 To 2
-            browser.Post("DropDownList1", "202501", "DropDownList2", "202502", "DropDownList3", "202601", "DropDownList4", "202602", "Button1", "Auswerten")
-            Assert.Equal(expected, Database.Query("TALSATIA-GMBH", "select Artikel, AuspraegungID, Kunde, Menge, Umsatz, Menge_vgl, Umsatz_vgl " &
-                "from hc_tb_umsatzauswertung_temp order by Artikel, AuspraegungID").Select(Function(r) String.Join(" ", r)))
+            browser.Post(Evaluation)
+            Assert.Equal(Evaluated, Figures())
             Assert.Equal(4, browser.GridRows("Grid1").Count)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub SalesEvaluationsOfUsersAtOnceAreNotMixed()
+        Dim browsers = {New Browser, New Browser, New Browser}
+        For Each browser In browsers
+            browser.Open("CRM_Umsatzauswertung.aspx")
+        Next
+        Parallel.ForEach(browsers, Sub(browser) browser.Post(Evaluation))
+        Assert.Equal(Evaluated, Figures())
     End Sub
 
     <Fact>
