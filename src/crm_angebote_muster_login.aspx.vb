@@ -1,4 +1,3 @@
-Imports System.Math
 Public Class crm_angebote_muster_login
     Inherits System.Web.UI.Page
 
@@ -7,7 +6,7 @@ Public Class crm_angebote_muster_login
     End Sub
 
     Protected Sub ImageButton1_Click(sender As Object, e As System.Web.UI.ImageClickEventArgs) Handles ImageButton1.Click
-        Dim clrText As String = "xx!!!xxx..."
+        Dim storedPassword As String = "xx!!!xxx..."
         Dim user As String
         Dim password As String
 
@@ -20,16 +19,13 @@ Public Class crm_angebote_muster_login
         Dim ds As New DataSet
         Dim sql_Data As New SqlClient.SqlDataAdapter(command)
         sql_Data.Fill(ds)
-        If ds.Tables(0).Rows.Count > 0 Then clrText = ds.Tables(0).Rows(0).Item("user_kennwortcrm")
-        If ds.Tables(0).Rows.Count = 0 OrElse password <> clrText Then
+        If ds.Tables(0).Rows.Count > 0 Then storedPassword = ds.Tables(0).Rows(0).Item("user_kennwortcrm")
+        If ds.Tables(0).Rows.Count = 0 OrElse password <> storedPassword Then
             MsgBox("Falsches Kennwort", MsgBoxStyle.OkOnly, "CRM")
             Exit Sub
         End If
 
-        Dim indexVent As String = user
-
-
-        Session.Add("ueb_vertreter", (indexVent))
+        Session.Add("ueb_vertreter", user)
         Response.Redirect("CRM_Angebote_Muster.aspx")
 
 

@@ -8,10 +8,10 @@ Public Class crm_login
     End Sub
 
     Protected Sub ImageButton1_Click(sender As Object, e As ImageClickEventArgs) Handles ImageButton1.Click
-        Dim temp As String = "xx!!!xxx..."
+        Dim gespeichertesKennwort As String = "xx!!!xxx..."
         Dim Benutzer As String
         Dim kennwort As String
-        Dim temp32 As String
+        Dim vertreter As String
 
         Benutzer = Request.Form("Text1")
         variablen.ueb_Benutzer = Benutzer ' abspeichern für alle weiteren passwörter
@@ -27,12 +27,12 @@ Public Class crm_login
         Dim cmdbuilder As New SqlClient.SqlCommandBuilder(sql_Data)
         sql_Data.Fill(ds)
         If ds.Tables(0).Rows.Count > 0 Then
-            temp = ds.Tables(0).Rows(0).Item("user_kennwortcrm")
-            temp32 = ds.Tables(0).Rows(0).Item("Matchcode")
+            gespeichertesKennwort = ds.Tables(0).Rows(0).Item("user_kennwortcrm")
+            vertreter = ds.Tables(0).Rows(0).Item("Matchcode")
         End If
         conn.Close()
-        If ds.Tables(0).Rows.Count > 0 AndAlso kennwort = temp Then
-            Session.Add("ueb_vertreter", temp32)
+        If ds.Tables(0).Rows.Count > 0 AndAlso kennwort = gespeichertesKennwort Then
+            Session.Add("ueb_vertreter", vertreter)
             Response.Redirect("PX_Vertreterauskunft.aspx")
         Else
             MsgBox("Falsches Kennwort", MsgBoxStyle.OkOnly, "CRM")
