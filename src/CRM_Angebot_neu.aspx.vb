@@ -19,10 +19,7 @@ Public Class CRM_Angebot_neu
         Dim cb As SqlCommandBuilder
         Dim sql As String
 
-        Dim result2 As New List(Of Object)()
         Dim i As Integer
-
-        Dim itm As ListItem = New ListItem("", "")
 
         ' From here every failing statement is skipped silently, so a NULL column leaves that
         ' textbox unchanged while the other fields still fill.
@@ -55,7 +52,7 @@ Public Class CRM_Angebot_neu
         conn.Close()
 
 
-        Dim result3 As New List(Of Object)()
+        Dim artikelListe As New List(Of Object)()
 
         sql = "select * from khkartikel order by [matchcode]"
         conn = New SqlConnection(ConnStringServerDB("dbserver.example\sqlexpress", "TALSATIA-GMBH"))
@@ -67,14 +64,14 @@ Public Class CRM_Angebot_neu
 
         For i = 0 To ds.Tables(0).Rows.Count - 1
             ' Value and text are both the matchcode.
-            result3.Add(New With {.value = ds.Tables(0).Rows(i)("matchcode"), .text = ds.Tables(0).Rows(i)("matchcode")})
+            artikelListe.Add(New With {.value = ds.Tables(0).Rows(i)("matchcode"), .text = ds.Tables(0).Rows(i)("matchcode")})
 
         Next
         conn.Close()
 
 
         ' Index 5 depends on the column order declared in the grid markup.
-        Grid1.Columns(5).DataSource = result3
+        Grid1.Columns(5).DataSource = artikelListe
 
 
     End Sub
@@ -82,8 +79,7 @@ Public Class CRM_Angebot_neu
 
     Function ConnStringServerDB(server As String, database As String)
 
-        ConnStringServerDB = "data source=" & server & ";initial catalog=" & database & ";user id=" & ConfigurationManager.AppSettings("DBUser") & ";Password=" & ConfigurationManager.AppSettings("DBPassword") & ";persist security info=False"
-        Return ConnStringServerDB
+        Return "data source=" & server & ";initial catalog=" & database & ";user id=" & ConfigurationManager.AppSettings("DBUser") & ";Password=" & ConfigurationManager.AppSettings("DBPassword") & ";persist security info=False"
     End Function
 
 End Class

@@ -16,16 +16,13 @@ Public Class CRM_Aufgaben
 
         ' Liste für Matchcode füllen
         Dim datensatz As DataSet
-        Dim datenzeile As DataRow
         Dim datenadapter As SqlDataAdapter
         Dim verbindung As SqlConnection
         Dim befehl As SqlCommand
         Dim befehlbuilder As SqlCommandBuilder
-        Dim reader As SqlDataReader
         Dim strSQL As String
         Dim x As Integer
         Dim listItems As List(Of Object) = New List(Of Object)()
-        Dim fullListItem As New ListItem("", "")
         strSQL = "select * from khkadressen where [gruppe]<>'LIEF' order by [matchcode]"
         verbindung = New SqlConnection(ConnStringServerDB("server-soft\sqlexpress", "TALSATIA-GMBH"))
         befehl = New SqlCommand(strSQL, verbindung)
@@ -48,7 +45,7 @@ Public Class CRM_Aufgaben
         ' each column receives.
         Grid1.Columns(3).DataSource = listItems
 
-        Dim listItems4 As List(Of Object) = New List(Of Object)()
+        Dim vertreterListItems As List(Of Object) = New List(Of Object)()
         strSQL = "select * from khkvertreter order by [user_kuerzelcrm]"
         verbindung = New SqlConnection(ConnStringServerDB("server-soft\sqlexpress", "TALSATIA-GMBH"))
         befehl = New SqlCommand(strSQL, verbindung)
@@ -57,44 +54,44 @@ Public Class CRM_Aufgaben
         befehlbuilder = New SqlCommandBuilder(datenadapter)
         datenadapter.Fill(datensatz)
         For x = 0 To datensatz.Tables(0).Rows.Count - 1
-            listItems4.Add(New With {
+            vertreterListItems.Add(New With {
         Key .value = datensatz.Tables(0).Rows(x)("user_kuerzelcrm"),
         Key .text = datensatz.Tables(0).Rows(x)("user_kuerzelcrm")
     })
         Next
         verbindung.Close()
         ' Columns 1 and 2 share one list of representative abbreviations.
-        Grid1.Columns(1).DataSource = listItems4
-        Grid1.Columns(2).DataSource = listItems4
+        Grid1.Columns(1).DataSource = vertreterListItems
+        Grid1.Columns(2).DataSource = vertreterListItems
 
-        Dim listItems2 As List(Of Object) = New List(Of Object)()
+        Dim statusListItems As List(Of Object) = New List(Of Object)()
         ' Status values are stored exactly as shown. Existing rows must use these spellings to
         ' match an entry.
-        listItems2.Add(New With {
+        statusListItems.Add(New With {
     Key .value = "Entwurf",
     Key .text = "Entwurf"
 })
-        listItems2.Add(New With {
+        statusListItems.Add(New With {
     Key .value = "nicht begonnen",
     Key .text = "nicht begonnen"
 })
-        listItems2.Add(New With {
+        statusListItems.Add(New With {
     Key .value = "in Bearbeitung",
     Key .text = "in Bearbeitung"
 })
-        listItems2.Add(New With {
+        statusListItems.Add(New With {
     Key .value = "Erledigt",
     Key .text = "Erledigt"
 })
-        listItems2.Add(New With {
+        statusListItems.Add(New With {
     Key .value = "wartet auf jemand anderen",
     Key .text = "wartet auf jemand anderen"
 })
-        listItems2.Add(New With {
+        statusListItems.Add(New With {
    Key .value = "zurückgestellt",
    Key .text = "zurückgestellt"
 })
-        Grid1.Columns(5).DataSource = listItems2
+        Grid1.Columns(5).DataSource = statusListItems
 
 
     End Sub
@@ -109,13 +106,10 @@ Public Class CRM_Aufgaben
     ''' which depends on implicit conversion to String.
     ''' </summary>
     Public Function ConnStringServerDB(ByVal server As String, ByVal database As String) As Object
-        Dim stre
-        stre = "data source=" & server _
+        Return "data source=" & server _
        + ";initial catalog=" & database _
        + ";user id=" & ConfigurationManager.AppSettings("DBUser") & ";Password=" & ConfigurationManager.AppSettings("DBPassword") _
        + ";persist security info=False"
-
-        ConnStringServerDB = stre
 
     End Function
 

@@ -24,19 +24,15 @@ Public Class CRM_AufgabenTickets
             DropDownList9.Value = TXTAdresse.Text
         End If
 
-        Dim Dropdata As New List(Of Object)()
-        Dim Listitem As New ListItem("", "")
-        Dim Listitem2 As ListItem
+        Dim DropdataKunden As New List(Of Object)()
         Dim i As Integer
 
         Dim strSQL As String
         Dim MyDataset As DataSet
-        Dim MyDatarow As DataRow
         Dim MyDataAdapter As SqlDataAdapter
         Dim MySqlConnection As SqlConnection
         Dim MySQLCommand As SqlCommand
         Dim MyCommandBuilder As SqlCommandBuilder
-        Dim objDataReader As SqlDataReader
 
         'Kundendaten
         strSQL = "select * from khkadressen where [gruppe]<>'LIEF' order by [matchcode]"
@@ -51,14 +47,14 @@ Public Class CRM_AufgabenTickets
             ' Rows with a null Name1 are skipped. Customers sharing a name appear twice with the
             ' same value and cannot be told apart.
             If Not IsDBNull(MyDataset.Tables(0).Rows(i).Item("Name1")) Then
-                Dropdata.Add(New With {.text = MyDataset.Tables(0).Rows(i).Item("Name1"), .value = MyDataset.Tables(0).Rows(i).Item("Name1")})
+                DropdataKunden.Add(New With {.text = MyDataset.Tables(0).Rows(i).Item("Name1"), .value = MyDataset.Tables(0).Rows(i).Item("Name1")})
             End If
 
         Next
         MySqlConnection.Close()
-        DropDownList9.DataSource = Dropdata
+        DropDownList9.DataSource = DropdataKunden
 
-        Dim Dropdata2 As New List(Of Object)()
+        Dim DropdataVertreter As New List(Of Object)()
         'Vertreterdaten
         strSQL = "select * from khkvertreter order by [user_kuerzelcrm]"
         MySqlConnection = New SqlConnection(ConnStringServerDB("dbserver.example\sqlexpress", "KUNDENDB"))
@@ -69,31 +65,31 @@ Public Class CRM_AufgabenTickets
         MyDataAdapter.Fill(MyDataset)
         For i = 0 To MyDataset.Tables(0).Rows.Count - 1
             ' Unlike the customer list, null codes are not filtered out.
-            Dropdata2.Add(New With {.text = MyDataset.Tables(0).Rows(i).Item("user_kuerzelcrm"), .value = MyDataset.Tables(0).Rows(i).Item("user_kuerzelcrm")})
+            DropdataVertreter.Add(New With {.text = MyDataset.Tables(0).Rows(i).Item("user_kuerzelcrm"), .value = MyDataset.Tables(0).Rows(i).Item("user_kuerzelcrm")})
 
         Next
         MySqlConnection.Close()
-        DropDownList5.DataSource = Dropdata2
+        DropDownList5.DataSource = DropdataVertreter
         ' Both representative dropdowns are bound to the same list.
-        DropDownList6.DataSource = Dropdata2
+        DropDownList6.DataSource = DropdataVertreter
 
         'Status 
-        Dim DDListX As New List(Of Object)()
-        DDListX.Add(New With {.text = "Entwurf", .value = "Entwurf"})
-        DDListX.Add(New With {.text = "nicht begonnen", .value = "nicht begonnen"})
-        DDListX.Add(New With {.text = "in Bearbeitung", .value = "in Bearbeitung"})
-        DDListX.Add(New With {.text = "Erledigt", .value = "Erledigt"})
-        DDListX.Add(New With {.text = "wartet auf jemand anderen", .value = "wartet auf jemand anderen"})
-        DDListX.Add(New With {.text = "zurückgestellt", .value = "zurückgestellt"})
-        DropDownList7.DataSource = DDListX
+        Dim DDListStatus As New List(Of Object)()
+        DDListStatus.Add(New With {.text = "Entwurf", .value = "Entwurf"})
+        DDListStatus.Add(New With {.text = "nicht begonnen", .value = "nicht begonnen"})
+        DDListStatus.Add(New With {.text = "in Bearbeitung", .value = "in Bearbeitung"})
+        DDListStatus.Add(New With {.text = "Erledigt", .value = "Erledigt"})
+        DDListStatus.Add(New With {.text = "wartet auf jemand anderen", .value = "wartet auf jemand anderen"})
+        DDListStatus.Add(New With {.text = "zurückgestellt", .value = "zurückgestellt"})
+        DropDownList7.DataSource = DDListStatus
 
         'Priorität
-        Dim DDListY As New List(Of Object)()
-        DDListY.Add(New With {.text = "normal", .value = "normal"})
-        DDListY.Add(New With {.text = "niedrig", .value = "niedrig"})
-        DDListY.Add(New With {.text = "hoch", .value = "hoch"})
-        DDListY.Add(New With {.text = "standby", .value = "standby"})
-        DropDownList8.DataSource = DDListY
+        Dim DDListPrioritaet As New List(Of Object)()
+        DDListPrioritaet.Add(New With {.text = "normal", .value = "normal"})
+        DDListPrioritaet.Add(New With {.text = "niedrig", .value = "niedrig"})
+        DDListPrioritaet.Add(New With {.text = "hoch", .value = "hoch"})
+        DDListPrioritaet.Add(New With {.text = "standby", .value = "standby"})
+        DropDownList8.DataSource = DDListPrioritaet
 
 
     End Sub

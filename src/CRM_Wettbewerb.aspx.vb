@@ -7,7 +7,7 @@ Public Class CRM_Wettbewerb
     Inherits System.Web.UI.Page
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim datac As New List(Of Object)()
+        Dim kundenListe As New List(Of Object)()
         ' Suppliers (group LIEF) are left out. Rows whose group is NULL also fail the <> test and
         ' are dropped. The sort sets the order of the choices.
         Dim SqLString As String = "select * from khkadressen where [gruppe]<>'LIEF' order by [matchcode]"
@@ -19,13 +19,13 @@ Public Class CRM_Wettbewerb
         SqlAdapter.Fill(DsKunden)
         Dim j As Integer
         For j = 0 To DsKunden.Tables(0).Rows.Count - 1
-            datac.Add(New With {Key .text = DsKunden.Tables(0).Rows(j)("Matchcode"), Key .value = DsKunden.Tables(0).Rows(j)("Matchcode")})
+            kundenListe.Add(New With {Key .text = DsKunden.Tables(0).Rows(j)("Matchcode"), Key .value = DsKunden.Tables(0).Rows(j)("Matchcode")})
         Next j
 
         DbConnection.Close()
         ' Column 7 is picked by position, so reordering the grid's columns in the markup moves
         ' this list to another column.
-        Grid1.Columns(7).DataSource = datac
+        Grid1.Columns(7).DataSource = kundenListe
     End Sub
     Function ConnStringServerDB(ByVal server As String, database As String)
         Return "data source=" + server + ";initial catalog=" + database + ";user id=" + ConfigurationManager.AppSettings("DBUser") + ";Password=" + ConfigurationManager.AppSettings("DBPassword") + ";persist security info=False"
