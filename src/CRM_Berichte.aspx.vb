@@ -88,7 +88,6 @@ Public Class CRM_Berichte
     Protected Sub Button2_Click(ByVal Sender As System.Object, ByVal e As Syncfusion.JavaScript.Web.ButtonEventArgs) Handles Button2.Click
 
 
-        Dim valueList = New List(Of Object)
         Dim SQLQuery As String
         Dim XDBCon As SqlClient.SqlConnection
         Dim XDBAdapter As SqlClient.SqlDataAdapter

@@ -17,7 +17,6 @@ Public Class CRM_Interessent
         Dim SQLConnection As SqlConnection
         Dim SQLCommand As SqlCommand
         Dim SQLCommandBuilder As SqlCommandBuilder
-        Dim SQLDataReader As SqlDataReader
         Dim SQLString As String
         Dim tanmax As Integer
 

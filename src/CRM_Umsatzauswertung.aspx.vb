@@ -27,7 +27,6 @@ Public Class CRM_Umsatzauswertung
             ' The command builder creates the DELETE, INSERT and UPDATE commands that da.Update sends,
             ' so the select must return the table's key columns.
             Dim cmdb As New SqlCommandBuilder(da)
-            Dim ReadR1 As SqlDataReader
             da.Fill(ds)
             ' Delete only marks each row as Deleted and leaves it in the collection, so a forward loop
             ' by index reaches every row.
@@ -64,7 +63,6 @@ Public Class CRM_Umsatzauswertung
                 Dim da1 As New SqlDataAdapter(cmd1)
                 Dim ds1 As New DataSet
                 Dim cmdb1 As New SqlCommandBuilder(da1)
-                Dim ReadR As SqlDataReader
                 da1.Fill(ds1)
                 If ds1.Tables(0).Rows.Count = 0 Then
                     Dim dr As DataRow = ds1.Tables(0).NewRow
@@ -125,7 +123,6 @@ Public Class CRM_Umsatzauswertung
                 Dim da1 As New SqlDataAdapter(cmd1)
                 Dim ds1 As New DataSet
                 Dim cmdb1 As New SqlCommandBuilder(da1)
-                Dim ReadR As SqlDataReader
                 da1.Fill(ds1)
                 If ds1.Tables(0).Rows.Count = 0 Then
                     Dim dr As DataRow = ds1.Tables(0).NewRow
